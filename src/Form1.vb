@@ -1,0 +1,737 @@
+Public Class Form1
+    ''' <summary>
+    ''' Paired arrays: the name in the first array and the price in the next share an index. Entries
+    ''' from 1 up are the catalogue. Index 0 holds the current pick, and the sums and output read
+    ''' only that slot. Prices never assigned stay 0.
+    ''' </summary>
+    Public cpu(30) As String
+    Public cpu1(30) As Long
+    Public gpu(30) As String
+    Public gpu1(30) As Long
+    Public ram(20) As String
+    Public ram1(20) As Long
+    Public mb(20) As String
+    Public mb1(20) As Long
+    Public power(20) As String
+    Public power1(20) As Long
+    Public lcd(20) As String
+    Public lcd1(20) As Long
+    Public box(20) As String
+    Public box1(20) As Long
+    Public hdd(20) As String
+    Public hdd1(20) As Long
+    Public ssd(20) As String
+    Public ssd1(20) As Long
+    Public fan(20) As String
+    Public fan1(20) As Long
+    Public sum As Long
+    Public sr As Long
+    ''' <summary>
+    ''' Fields without As are Object. m holds the budget text, and i, j, p and sc hold array
+    ''' indexes. j is reused by each step in turn.
+    ''' </summary>
+    Private p
+    Private a = 0
+    Private m
+    Private i
+    Private j
+    Public flag = 1
+    Private min As Long
+    Private sc
+    Private t As Long
+    Private z
+
+    Private area
+
+
+    ''' <summary>
+    ''' Fills the part catalogue and the drop-down lists. The item count check makes the lists fill
+    ''' only once.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        On Error Resume Next
+
+        cpu(1) = "Intel 奔腾 G620（盒）"
+        cpu(2) = "Intel 酷睿i3 2100（盒）"
+        cpu(3) = "Intel 酷睿i5 2300或2310或2320（盒）"
+        cpu(4) = "Intel 酷睿i7 2600（盒）"
+        cpu(5) = "Intel 酷睿i7 2600K（盒）"
+        cpu(6) = "Intel 赛扬 D 336 2.8G 64位（散）"
+        cpu(7) = "Intel 酷睿i7 980X（至尊版）/散"
+        cpu(8) = "Intel 酷睿i7 990X（至尊版）/盒"
+        cpu(9) = "Intel 酷睿i3 2100（散）"
+        cpu(10) = "Intel 酷睿i5 2300（散）"
+        cpu(11) = "Intel 酷睿i5 2500K"
+        cpu(12) = "AMD 羿龙II X4 955（黑盒）"
+        cpu(13) = "AMD 羿龙II X6 1055T（盒）"
+        cpu(14) = "AMD 羿龙II X6 1100T（盒）"
+        cpu(15) = "AMD 羿龙II X6 1090T（盒）"
+        cpu(16) = "AMD FX-8120"
+        cpu(17) = "AMD FX-4100"
+        cpu(18) = "AMD A8 3850（盒） "
+        cpu(19) = "AMD A6 3650 CPU"
+        cpu(20) = "AMD FX-6100 "
+        cpu(21) = "AMD A6 3500 CPU"
+
+
+
+        cpu1(1) = 490
+        cpu1(2) = 750
+        cpu1(3) = 1180
+        cpu1(4) = 1920
+        cpu1(5) = 2060
+        cpu1(6) = 80
+        cpu1(7) = 6300
+        cpu1(8) = 8000
+        cpu1(9) = 710
+        cpu1(10) = 1065
+        cpu1(11) = 1559
+        cpu1(16) = 1700
+        cpu1(17) = 860
+        cpu1(18) = 1050
+        cpu1(19) = 820
+        cpu1(20) = 1280
+        cpu1(21) = 560
+
+
+        mb(1) = "斯巴达克MIH61M-DU3-LF "
+        mb(2) = "华硕P8H61-M LE "
+        mb(3) = "微星PH67S-C43(B3) "
+        mb(4) = "华硕p8h67  "
+        mb(5) = "华硕 P8z68-v "
+        mb(6) = "华硕 P8z68-v pro "
+        mb(7) = "技嘉 GA-G31M-ES2C "
+        mb(8) = "华硕 Rampage III Black Edition "
+        mb(9) = "技嘉GA-970A-D3"
+        mb(10) = "华硕M5A97 PRO "
+        mb(11) = "微星A75MA-G55 主板"
+        mb(12) = "华擎A75 PRO4 "
+        mb(13) = "昂达A75T魔固版 "
+        mb(14) = "七彩虹战斧C.A75 X5 V14 "
+
+        mb1(1) = 399
+        mb1(2) = 499
+        mb1(3) = 799
+        mb1(4) = 999
+        mb1(5) = 1599
+        mb1(6) = 1799
+        mb1(7) = 399
+        mb1(8) = 4999
+        mb1(9) = 899
+        mb1(10) = 799
+        mb1(11) = 699
+        mb1(12) = 839
+        mb1(13) = 499
+        mb1(14) = 599
+
+        ram(1) = "威刚 2GB DDR3 1333（万紫千红）"
+        ram(2) = "金士顿 4GB DDR3 1333"
+        ram(3) = "威刚 4GB DDR3 1333（万紫千红） "
+        ram(4) = "金士顿 4GB DDR3 1333 ×2"
+        ram(5) = "三星 金条4GB DDR3 1333"
+        ram(6) = "威刚 4GB DDR3 1600G（游戏威龙双通道）"
+        ram(7) = "金士顿 HyperX 6GB DDR3 1600（三通道)*2"
+        ram(8) = "海盗船 CMG6GX3M3A2000C7(三通道装) "
+        ram(9) = "海盗船 TW3X4G2000C9DF × 3"
+        ram(10) = "威刚 4GB DDR3 1333（万紫千红）*2"
+
+
+        ram1(1) = 80
+        ram1(2) = 145
+        ram1(3) = 140
+        ' Priced as twice entry 2: 145 * 2 = 290.
+        ram1(4) = ram1(2) * 2
+        ram1(5) = 290
+        ram1(6) = 320
+        ram1(7) = 1120
+        ram1(8) = 5699
+        ram1(9) = 22500
+        ram1(10) = ram1(3) * 2
+
+
+        hdd(1) = "希捷 500GB 7200.12 16M（串口/散）ST3"
+        hdd(2) = "WD WD5000AAKX 500GB蓝盘"
+        hdd(3) = "希捷Barracuda 1TB SATA 6Gb/s 32M 7200.12"
+        hdd(4) = "日立 P7K500 250GB 7200转 8MB"
+        hdd(5) = "日立 T7K500 320GB 7200转 16MB"
+        hdd(6) = "希捷 1TB SATA2 32M 7200.12/ST3100052"
+        hdd(7) = "日立 7K1000.C 1TB 7200转 32MB"
+        hdd(8) = "希捷 Barracuda XT 3TB（ST33000651AS）"
+        hdd(9) = "希捷 Barracuda XT 3TB（ST33000651AS）×4"
+        hdd(10) = "日立 P7K500 500GB 7200转 16MB"
+        hdd(11) = "WD 1TB 7200转 64M（串口WD10EURS） "
+
+        hdd1(1) = 250
+        hdd1(2) = 285
+        hdd1(3) = 350
+        ' Nothing assigned to a Long stores 0.
+        hdd1(4) = Nothing
+        hdd1(5) = 250
+        hdd1(6) = Nothing
+        hdd1(7) = 325
+        hdd1(8) = 1270
+        ' Four of entry 8: 1270 * 4 = 5080.
+        hdd1(9) = hdd1(8) * 4
+        hdd1(10) = 260
+        hdd1(11) = 375
+
+
+        gpu(1) = "微星R6850 hawk"
+        gpu(2) = "影驰GTX550Ti 黑将"
+        gpu(3) = "影驰GTX560 Ti黑将"
+        gpu(4) = "蓝宝 HD5670 512M GDDR5 至尊版"
+        gpu(5) = "蓝宝HD6790 1GB GDDR5 白金版 "
+        gpu(6) = "微星 R6790 至尊 1G"
+        gpu(7) = "影驰 GTX570 黑将"
+        gpu(8) = "索泰 GTX590 极速版"
+        gpu(9) = "华硕 ENGTX590/3DIS/3GD5"
+        gpu(10) = "华硕 ENGTX590/3DIS/3GD5 *2"
+        gpu(11) = "华硕 ARES/2DIS/4GD5"
+        gpu(12) = "华硕 ARES/2DIS/4GD5*2"
+        gpu(13) = "华硕MATRIX GTX580 P/2DIS/1536MD5"
+        gpu(14) = "华硕MATRIX GTX580 P/2DIS/1536MD5*4"
+        gpu(15) = "影驰 GT430虎将 D5"
+        gpu(16) = "索泰 GTX550Ti-1GD5雷霆版"
+        gpu(17) = "影驰 GTS450黑将"
+        gpu(18) = "影驰GTX460黑将版"
+        gpu(19) = "影驰 GT430黑将"
+        gpu(20) = "七彩虹 iGame450 烈焰战神 U 1024M(鲨鱼仿生学)"
+        gpu(21) = "镭风 HD6850 Xstorm 1GB"
+        gpu(22) = "集成"
+
+
+        gpu1(1) = 1099
+        gpu1(2) = 899
+        gpu1(3) = 1699
+        gpu1(4) = 499
+        gpu1(5) = 999
+        gpu1(6) = 1099
+        gpu1(7) = 2299
+        gpu1(8) = 6999
+        gpu1(9) = 7999
+        ' Derived prices: entry 10 is 7999 * 2 = 15998, entry 12 is 9999 * 2 = 19998, entry 14 is
+        ' 5299 * 4 = 21196.
+        gpu1(10) = gpu1(9) * 2
+        gpu1(11) = 9999
+        gpu1(12) = gpu1(11) * 2
+        gpu1(13) = 5299
+        gpu1(14) = gpu1(13) * 4
+        gpu1(15) = 499
+        gpu1(16) = Nothing
+        gpu1(17) = 799
+        gpu1(18) = 1399
+        gpu1(19) = 599
+        gpu1(20) = 799
+        gpu1(21) = 1399
+        gpu1(22) = Nothing
+
+        box(1) = " 酷冷至尊霹雳战神（TC-230-KKP1）"
+        box(2) = "先马 冰麒麟i9"
+        box(3) = "酷冷至尊 特警430"
+        box(4) = "自选"
+
+        box1(1) = 190
+        box1(2) = 399
+        box1(3) = 329
+        box1(4) = 300
+
+        power(1) = "机箱自带"
+        power(2) = " 航嘉多核DH6"
+        power(3) = "航嘉冷静王钻石2.3+版"
+        power(4) = "航嘉冷静王至尊版"
+        power(5) = "ANTEC VP550P"
+        power(6) = "鑫谷 GP700G"
+        power(7) = "酷冷至尊 Silent Pro Gold 1200W"
+        power(8) = "Tt ToughPower 1500W（W0171）"
+        power(9) = "阿尔萨斯 EPS 1500ELA（80+）"
+
+        power1(1) = Nothing
+        power1(2) = 368
+        power1(3) = 248
+        power1(4) = 419
+        power1(5) = 449
+        power1(6) = 859
+        power1(7) = 2399
+        power1(8) = 2480
+        power1(9) = 3480
+
+        lcd(1) = "AOC 919SW+"
+        lcd(2) = "三星E2220W 液晶显示器        "
+        lcd(3) = "LG E1948S"
+        lcd(4) = "AOC e2343F（LED屏）"
+        lcd(5) = "AOC E941S（LED屏）"
+        lcd(6) = "三星S23A300B 液晶显示器"
+        lcd(7) = "三星 S24A350H"
+        lcd(8) = "三星 PX2370 "
+        lcd(9) = "戴尔 U2711"
+        lcd(10) = "戴尔 U3011"
+        lcd(11) = "三星 EX1920W"
+        lcd(12) = "优冠科技 VIEWG A2056"
+        lcd(13) = "三星 S27A950D "
+
+        lcd1(1) = 650
+        lcd1(2) = 960
+        lcd1(3) = 828
+        lcd1(4) = 1080
+        lcd1(5) = 730
+        lcd1(6) = 1299
+        lcd1(7) = 1670
+        lcd1(8) = 2200
+        lcd1(9) = 7500
+        lcd1(10) = 8600
+        lcd1(11) = 819
+        lcd1(12) = 588
+        lcd1(13) = 4239
+
+        fan(1) = "超频三Q版青蛇 10版（PA-803AL-1/-A"
+        fan(2) = "九州风神 冰凌400 黑玉至尊"
+        fan(3) = "猫头鹰 NH-D14"
+        fan(4) = "酷冷至尊 V10"
+        fan(5) = "超频三 红海10静音版（HP-9219）"
+        fan(6) = "超频三 红海至尊版 "
+
+        fan1(1) = 25
+        fan1(2) = 169
+        fan1(3) = 580
+        fan1(4) = 1219
+        fan1(5) = 93
+        fan1(6) = 165
+
+        '初始化下拉列表
+        If ComboBox1.Items.Count = 0 Then
+            ' Item 0 is the auto entry, so SelectedIndex n lines up with array index n. Items must
+            ' stay in array order for hand picks to map to the right part.
+            ComboBox1.Items.Add("自动选择")
+            For z = 1 To 21 Step 1
+                ComboBox1.Items.Add(cpu(z))
+            Next
+
+            ComboBox2.Items.Add("自动选择")
+            For z = 1 To 14 Step 1
+                ComboBox2.Items.Add(mb(z))
+            Next
+
+            ComboBox3.Items.Add("自动选择")
+            For z = 1 To 10 Step 1
+                ComboBox3.Items.Add(ram(z))
+            Next
+
+            ComboBox4.Items.Add("自动选择")
+            For z = 1 To 11 Step 1
+                ComboBox4.Items.Add(hdd(z))
+            Next
+
+            ComboBox5.Items.Add("自动选择")
+            ' Only entries 1 to 21 are listed, so entry 22 cannot be picked by hand.
+            For z = 1 To 21 Step 1
+                ComboBox5.Items.Add(gpu(z))
+            Next
+
+
+            ComboBox7.Items.Add("自动选择")
+            For z = 1 To 4 Step 1
+                ComboBox7.Items.Add(box(z))
+            Next
+
+            ComboBox6.Items.Add("自动选择")
+            For z = 1 To 13 Step 1
+                ComboBox6.Items.Add(lcd(z))
+            Next
+
+            ComboBox8.Items.Add("自动选择")
+            For z = 1 To 6 Step 1
+                ComboBox8.Items.Add(fan(z))
+            Next
+
+            ComboBox10.Items.Add("自动选择")
+            For z = 1 To 9 Step 1
+                ComboBox10.Items.Add(power(z))
+            Next
+
+
+            ComboBox1.SelectedIndex = 0
+            ComboBox2.SelectedIndex = 0
+            ComboBox3.SelectedIndex = 0
+            ComboBox4.SelectedIndex = 0
+            ComboBox5.SelectedIndex = 0
+            ComboBox6.SelectedIndex = 0
+            ComboBox7.SelectedIndex = 0
+            ComboBox8.SelectedIndex = 0
+            ComboBox10.SelectedIndex = 0
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Builds the parts list for the typed budget. Each part is either auto-picked from budget
+    ''' bands or taken from its drop-down, then copied into slot 0 before the total is shown.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        ' Any runtime error from here on jumps to label 10 and shows the "not found" message. A
+        ' budget text that cannot convert to a number fails at the first comparison and lands
+        ' there too.
+        On Error GoTo 10
+        ' m keeps the raw text. Each comparison below converts it to a number.
+        m = TextBox1.Text
+        '智能分配
+        If ComboBox1.SelectedIndex = 0 Then
+            If CheckBox1.Checked = False Then
+
+                If m <= 2000 Then
+                    i = 6
+                ElseIf m > 2000 And m <= 3000 Then
+                    i = 1
+                ElseIf m > 3000 And m <= 5000 Then
+                    i = 2
+                ElseIf m > 5000 And m <= 7000 Then
+                    i = 3
+                ElseIf m > 7000 And m <= 10000 Then
+                    i = 4
+                ElseIf m > 10000 And m <= 20000 Then
+                    i = 5
+                ElseIf m > 20000 Then
+                    i = 8
+                End If
+            Else
+
+                ' The AMD bands put each boundary in the upper band, unlike the Intel bands. A
+                ' budget of 3000 gives entry 1 on Intel but entry 19 here.
+                If m < 3000 Then
+                    i = 21
+                ElseIf m >= 3000 And m < 5000 Then
+                    i = 19
+                ElseIf m >= 5000 And m < 8000 Then
+                    i = 20
+                Else
+                    i = 16
+
+                End If
+            End If
+        Else
+
+
+            i = ComboBox1.SelectedIndex
+        End If
+
+
+        ' Slot 0 is what the totals and the output read.
+        cpu(0) = cpu(i)
+        cpu1(0) = cpu1(i)
+
+        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+        sr = m - sum
+
+        '智能推荐主板
+        If ComboBox2.SelectedIndex = 0 Then
+
+
+            If CheckBox1.Checked = False Then
+                ' The board follows the chosen CPU index, not the budget. Hand-picked CPUs 2 and 9
+                ' share a board, and so do 3 and 10.
+                If i = 6 Then
+                    j = 7
+                ElseIf i = 1 Then
+                    j = 2
+                ElseIf (i = 2 Or i = 9) Then
+                    j = 2
+                ElseIf (i = 3 Or i = 10) Then
+                    j = 3
+                ElseIf i = 4 Then
+                    j = 4
+                ElseIf i = 5 Then
+                    j = 6
+                ElseIf (i = 8 Or i = 7) Then
+                    j = 8
+                ElseIf i = 11 Then
+                    j = 5
+                End If
+            Else
+                If (i = 21) Then
+
+                    j = 14
+                ElseIf i = 19 Then
+
+                    j = 11
+                ElseIf i = 20 Then
+                    j = 10
+                Else
+                    ' Every other AMD choice, including hand-picked CPUs, gets board 9.
+                    j = 9
+                End If
+
+            End If
+        Else
+            j = ComboBox2.SelectedIndex
+        End If
+        mb(0) = mb(j)
+        mb1(0) = mb1(j)
+        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+
+
+        '智能推荐内存
+        If ComboBox3.SelectedIndex = 0 Then
+            If m <= 2000 Then
+                j = 1
+            ElseIf m > 2000 And m <= 6000 Then
+                j = 3
+            ElseIf m > 6000 Then
+                j = 4
+
+            End If
+        Else
+            j = ComboBox3.SelectedIndex
+        End If
+        ram(0) = ram(j)
+        ram1(0) = ram1(j)
+        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+
+
+        '智能推荐硬盘
+        If ComboBox4.SelectedIndex = 0 Then
+
+            If m <= 4000 Then
+                j = 2
+            ElseIf m > 4000 And m <= 8000 Then
+                j = 11
+            ElseIf m > 8000 And m <= 40000 Then
+                j = 8
+            Else
+                j = 9
+            End If
+        Else
+            j = ComboBox4.SelectedIndex
+        End If
+        hdd(0) = hdd(j)
+        hdd1(0) = hdd1(j)
+        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+
+
+        ' From here the total also counts the cooler.
+        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+
+        '智能推荐机箱
+        If ComboBox7.SelectedIndex = 0 Then
+            If m <= 2000 Then
+                j = 1
+            ElseIf m > 2000 And m <= 3000 Then
+                j = 3
+            ElseIf m > 3000 And m <= 5000 Then
+                j = 4
+            ElseIf m > 5000 Then
+                j = 2
+            End If
+        Else
+            j = ComboBox7.SelectedIndex
+        End If
+        box(0) = box(j)
+        box1(0) = box1(j)
+
+        '智能推荐电源
+        If ComboBox10.SelectedIndex = 0 Then
+
+            ' j still holds the case index chosen just above, so this step must stay right after
+            ' the case step. Case entries 1 and 3 get power entry 1, whose price is 0 because it
+            ' was set to Nothing.
+            If j <> 1 And j <> 3 Then
+
+                If m <= 3000 Then
+                    p = 3
+                ElseIf m > 3000 And m <= 5000 Then
+                    p = 2
+                ElseIf m > 5000 And m <= 7000 Then
+                    p = 5
+                ElseIf m > 7000 And m <= 10000 Then
+                    p = 6
+                ElseIf m > 10000 And m <= 20000 Then
+                    p = 7
+                ElseIf m > 20000 And m <= 50000 Then
+                    p = 8
+                Else
+                    p = 9
+                End If
+
+            Else
+                p = 1
+            End If
+
+        Else
+
+            p = ComboBox10.SelectedIndex
+
+        End If
+        power(0) = power(p)
+        power1(0) = power1(p)
+
+        '智能推荐散热风扇
+        If ComboBox8.SelectedIndex = 0 Then
+            ' InStr returns 0 when the marker is absent, which counts as False. The cooler is then
+            ' auto-picked only for CPUs whose name has the marker. The bands are 500 or less, 500
+            ' to below 1800, and 1800 or more.
+            If InStr(cpu(0), "散") Then
+
+                If cpu1(0) <= 500 Then
+                    j = 1
+                ElseIf cpu1(0) > 500 And cpu1(0) < 1800 Then
+                    j = 2
+                Else
+                    j = 3
+                End If
+            End If
+        Else
+            j = ComboBox8.SelectedIndex
+        End If
+        fan(0) = fan(j)
+        fan1(0) = fan1(j)
+
+
+        '智能推荐显卡
+        If CheckBox2.Checked = True Then
+            If ComboBox5.SelectedIndex = 0 Then
+                If m <= 2000 Then
+                    ' j = 0 means integrated graphics. It is reached only for budgets of 2000 or
+                    ' less.
+                    j = 0
+                ElseIf m > 2000 And m <= 2500 Then
+                    j = 15
+                ElseIf m > 2500 And m <= 3000 Then
+                    j = 19
+                ElseIf m > 3000 And m <= 4000 Then
+                    j = 20
+                ElseIf m > 4000 And m <= 5000 Then
+                    j = 1
+                ElseIf m > 5000 And m <= 6000 Then
+                    j = 18
+                ElseIf m > 6000 And m <= 7000 Then
+                    j = 3
+                ElseIf m > 7000 And m <= 10000 Then
+                    j = 7
+                ElseIf m > 10000 And m <= 20000 Then
+                    j = 13
+                ElseIf m > 20000 Then
+                    j = 9
+                End If
+            Else
+                j = ComboBox5.SelectedIndex
+            End If
+        Else
+            ' The remaining budget is the typed amount less the parts already in slot 0.
+            sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+            sr = m - sum
+
+            ' 100000 marks "nothing fitted". A remainder of 100000 or more never beats it, so that
+            ' case also falls back to entry 12.
+            min = 100000
+
+            ' Without the monitor box checked, the card is the one among entries 1 to 13 that
+            ' leaves the smallest non-negative remainder. With sr = 2000, entry 3 (1699) wins,
+            ' leaving 301. On a tie, strict < keeps the lower index.
+            For sc = 1 To 13
+                t = sr - gpu1(sc)
+                If t >= 0 And t < min Then
+                    min = t
+                    j = sc
+                End If
+
+            Next
+            ' No card fits the remaining budget, so entry 12 is used whatever its price.
+            If min = 100000 Then
+                j = 12
+            End If
+
+        End If
+
+        If j = 0 Then
+            gpu(0) = "集成"
+            ' Nothing stored in a Long gives 0, so integrated graphics adds nothing to the total.
+            gpu1(0) = Nothing
+        Else
+
+            gpu(0) = gpu(j)
+            gpu1(0) = gpu1(j)
+
+        End If
+
+
+        '智能推荐显示器
+        If CheckBox2.Checked = True Then
+            ' The monitor is chosen only while the box is checked. Otherwise lcd(0) keeps whatever
+            ' it held before.
+            If ComboBox6.SelectedIndex = 0 Then
+
+
+                sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+                sr = m - sum
+
+                min = 100000
+                ' Same smallest-remainder search as for the card, over monitor entries 1 to 13.
+                ' Entries 1 and 6 tie on price only for cards, not here.
+                For sc = 1 To 13
+                    t = sr - lcd1(sc)
+                    If t >= 0 And t < min Then
+                        min = t
+                        j = sc
+                    End If
+                Next
+                If min = 100000 Then
+                    j = 12
+                End If
+
+            Else
+
+                j = ComboBox6.SelectedIndex
+
+            End If
+
+            lcd(0) = lcd(j)
+            lcd1(0) = lcd1(j)
+        End If
+
+
+        ' ssd1 is never filled in this code, so it always adds 0.
+        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+        ' a is never changed in the code shown, so this branch always runs unless an error jumped
+        ' to label 10.
+        If a = 0 Then
+            TextBox2.Text = "CPU  " + cpu(0)
+            ' CStr of the price with the currency suffix, for example 490 shows as "490元".
+            TextBox11.Text = (CStr(cpu1(0)) & "元")
+
+            TextBox3.Text = "主板  " + mb(0)
+            TextBox12.Text = (CStr(mb1(0)) & "元")
+
+            TextBox4.Text = "内存  " + ram(0)
+            TextBox13.Text = (CStr(ram1(0)) & "元")
+
+            TextBox5.Text = "硬盘  " + hdd(0)
+            TextBox14.Text = (CStr(hdd1(0)) & "元")
+
+            TextBox6.Text = "显卡  " + gpu(0)
+            TextBox15.Text = (CStr(gpu1(0)) & "元")
+
+            TextBox7.Text = "LCD  " + lcd(0)
+            TextBox16.Text = (CStr(lcd1(0)) & "元")
+
+            TextBox8.Text = "机箱  " + box(0)
+            TextBox17.Text = (CStr(box1(0)) & "元")
+
+            TextBox9.Text = "散热器  " + fan(0)
+            TextBox18.Text = (CStr(fan1(0)) & "元")
+
+            TextBox10.Text = "电源  " + power(0)
+            TextBox20.Text = (CStr(power1(0)) & "元")
+
+            Label11.Text = "合计金额：" & (CStr(sum) & "元")
+
+        Else
+10:
+            MsgBox("没有找到您需要的配置")
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Shell("explorer", "http//www.example")
+    End Sub
+End Class
