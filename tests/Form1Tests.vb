@@ -119,6 +119,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub AuthorLinkHandsTheAddressToExplorer()
+        Dim log = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("EXPLORER_LOG", log)
+        Using f = Open()
+            Dim link = Find(Of LinkLabel)(f, "LinkLabel2")
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+            For k = 1 To 50
+                If IO.File.ReadAllText(log) <> "" Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal("http//www.example" & vbLf, IO.File.ReadAllText(log))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SmallBudgetRules()
         Using f = Open()
             Dim list = Look(f, "2000")
