@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports WindowsApplication1
-Imports Xunit
-
 ''' <summary>
 ''' Drives Form1 as a user does: show it, set the controls, press 查看, read the list.
 ''' </summary>
