@@ -18,9 +18,10 @@ Public Class Form1Tests
         Find(Of TextBox)(f, "TextBox1").Text = budget
         Find(Of Button)(f, "Button1").PerformClick()
         Dim rows As New List(Of String)
-        For Each pair In {"2 11", "3 12", "4 13", "5 14", "6 15", "7 16", "8 17", "9 18", "10 20"}
-            Dim n = pair.Split(" "c)
-            rows.Add(Find(Of TextBox)(f, "TextBox" & n(0)).Text & " | " & Find(Of TextBox)(f, "TextBox" & n(1)).Text)
+        Dim names = {2, 3, 4, 5, 6, 7, 8, 9, 10}
+        Dim prices = {11, 12, 13, 14, 15, 16, 17, 18, 20}
+        For k = 0 To 8
+            rows.Add(Find(Of TextBox)(f, "TextBox" & names(k)).Text & " | " & Find(Of TextBox)(f, "TextBox" & prices(k)).Text)
         Next
         rows.Add(Find(Of Label)(f, "Label11").Text)
         Return rows.ToArray()
