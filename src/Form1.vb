@@ -427,7 +427,8 @@ Public Class Form1
         If ComboBox2.SelectedIndex = 0 Then
 
 
-            If CheckBox1.Checked = False Then
+            ' A hand-picked AMD CPU (entries from 12 up) takes the AMD boards even with the box clear.
+            If CheckBox1.Checked = False And i < 12 Then
                 ' The board follows the chosen CPU index, not the budget. Hand-picked CPUs 2 and 9
                 ' share a board, and so do 3 and 10.
                 If i = 6 Then

@@ -65,6 +65,10 @@ Public Class Form1Tests
             Dim list = Look(f, "5000")
             Assert.Equal("CPU  AMD FX-6100  | 1280元", list(0))
             Assert.Equal("主板  华硕M5A97 PRO  | 799元", list(1))
+            ' A hand-picked AMD CPU gets an AMD board with the box clear too.
+            Find(Of CheckBox)(f, "CheckBox1").Checked = False
+            Find(Of ComboBox)(f, "ComboBox1").SelectedIndex = 19
+            Assert.Equal("主板  微星A75MA-G55 主板 | 699元", Look(f, "5000")(1))
         End Using
     End Sub
 
