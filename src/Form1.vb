@@ -568,8 +568,8 @@ Public Class Form1
         '智能推荐散热风扇
         If ComboBox8.SelectedIndex = 0 Then
             ' InStr returns 0 when the marker is absent, which counts as False. The cooler is then
-            ' auto-picked only for CPUs whose name has the marker. The bands are 500 or less, 500
-            ' to below 1800, and 1800 or more.
+            ' auto-picked only for CPUs whose name has the marker; any other CPU gets none. The
+            ' bands are 500 or less, 500 to below 1800, and 1800 or more.
             If InStr(cpu(0), "散") Then
 
                 If cpu1(0) <= 500 Then
@@ -579,6 +579,10 @@ Public Class Form1
                 Else
                     j = 3
                 End If
+            Else
+                fan(0) = Nothing
+                fan1(0) = Nothing
+                j = 0
             End If
         Else
             j = ComboBox8.SelectedIndex

@@ -50,11 +50,11 @@ Public Class Form1Tests
                           "内存  威刚 4GB DDR3 1333（万紫千红）  | 140元",
                           "硬盘  WD 1TB 7200转 64M（串口WD10EURS）  | 375元",
                           "显卡  微星R6850 hawk | 1099元",
-                          "LCD  优冠科技 VIEWG A2056 | 588元",
+                          "LCD  三星S23A300B 液晶显示器 | 1299元",
                           "机箱  自选 | 300元",
-                          "散热器  酷冷至尊 V10 | 1219元",
+                          "散热器   | 0元",
                           "电源   航嘉多核DH6 | 368元",
-                          "合计金额：5338元"}, Look(f, "5000"))
+                          "合计金额：4830元"}, Look(f, "5000"))
         End Using
     End Sub
 
@@ -92,10 +92,10 @@ Public Class Form1Tests
         Using f = Open()
             Find(Of CheckBox)(f, "CheckBox2").Checked = False
             Dim list = Look(f, "6000")
-            ' The other parts come to 3511, leaving 2489: card entry 7 (2299) leaves the least.
+            ' The other parts come to 3342, leaving 2658: card entry 7 (2299) leaves the least.
             Assert.Equal("显卡  影驰 GTX570 黑将 | 2299元", list(4))
             Assert.Equal("LCD   | 0元", list(5))
-            Assert.Equal("合计金额：5810元", list(9))
+            Assert.Equal("合计金额：5641元", list(9))
         End Using
     End Sub
 
@@ -163,7 +163,7 @@ Public Class Form1Tests
     Public Sub WithoutMonitorAndNoCardThatFitsCardTwelveIsTaken()
         Using f = Open()
             Find(Of CheckBox)(f, "CheckBox2").Checked = False
-            Assert.Equal("显卡  华硕 ARES/2DIS/4GD5*2 | 19998元", Look(f, "2500")(4))
+            Assert.Equal("显卡  华硕 ARES/2DIS/4GD5*2 | 19998元", Look(f, "2100")(4))
         End Using
     End Sub
 End Class
