@@ -621,13 +621,13 @@ Public Class Form1
                 j = ComboBox5.SelectedIndex
             End If
         Else
-            ' The remaining budget is the typed amount less the parts already in slot 0.
-            sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+            ' The remaining budget is the typed amount less the parts chosen so far. The card and
+            ' monitor in slot 0 are still those of the last click, so they are left out.
+            sum = cpu1(0) + ram1(0) + mb1(0) + power1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
             sr = m - sum
 
-            ' 100000 marks "nothing fitted". A remainder of 100000 or more never beats it, so that
-            ' case also falls back to entry 12.
-            min = 100000
+            ' Long.MaxValue marks "nothing fitted"; any remainder beats it.
+            min = Long.MaxValue
 
             ' Without the monitor box checked, the card is the one among entries 1 to 13 that
             ' leaves the smallest non-negative remainder. With sr = 2000, entry 3 (1699) wins,
@@ -640,9 +640,9 @@ Public Class Form1
                 End If
 
             Next
-            ' No card fits the remaining budget, so entry 12 is used whatever its price.
-            If min = 100000 Then
-                j = 12
+            ' No card fits the remaining budget, so the cheapest, entry 4, is used.
+            If min = Long.MaxValue Then
+                j = 4
             End If
 
         End If
@@ -661,15 +661,15 @@ Public Class Form1
 
         '智能推荐显示器
         If CheckBox2.Checked = True Then
-            ' The monitor is chosen only while the box is checked. Otherwise lcd(0) keeps whatever
-            ' it held before.
+            ' The monitor is chosen only while the box is checked. Otherwise none is listed.
             If ComboBox6.SelectedIndex = 0 Then
 
 
-                sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+                ' The monitor in slot 0 is still that of the last click, so it is left out.
+                sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
                 sr = m - sum
 
-                min = 100000
+                min = Long.MaxValue
                 ' Same smallest-remainder search as for the card, over monitor entries 1 to 13.
                 ' Entries 1 and 6 tie on price only for cards, not here.
                 For sc = 1 To 13
@@ -679,7 +679,7 @@ Public Class Form1
                         j = sc
                     End If
                 Next
-                If min = 100000 Then
+                If min = Long.MaxValue Then
                     j = 12
                 End If
 
@@ -691,6 +691,9 @@ Public Class Form1
 
             lcd(0) = lcd(j)
             lcd1(0) = lcd1(j)
+        Else
+            lcd(0) = Nothing
+            lcd1(0) = Nothing
         End If
 
 

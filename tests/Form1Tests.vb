@@ -55,6 +55,10 @@ Public Class Form1Tests
                           "散热器   | 0元",
                           "电源   航嘉多核DH6 | 368元",
                           "合计金额：4830元"}, Look(f, "5000"))
+            ' A second click gives the same list.
+            Assert.Equal("合计金额：4830元", Look(f, "5000")(9))
+            ' The monitor leaving the smallest remainder is the dearest when all leave over 100000.
+            Assert.Equal("LCD  戴尔 U3011 | 8600元", Look(f, "150000")(5))
         End Using
     End Sub
 
@@ -90,12 +94,15 @@ Public Class Form1Tests
     <Fact>
     Public Sub WithoutMonitorTheCardLeavesTheSmallestRemainder()
         Using f = Open()
+            Look(f, "6000")
             Find(Of CheckBox)(f, "CheckBox2").Checked = False
-            Dim list = Look(f, "6000")
-            ' The other parts come to 3342, leaving 2658: card entry 7 (2299) leaves the least.
-            Assert.Equal("显卡  影驰 GTX570 黑将 | 2299元", list(4))
-            Assert.Equal("LCD   | 0元", list(5))
-            Assert.Equal("合计金额：5641元", list(9))
+            ' The other parts come to 3342, leaving 2658: card entry 7 (2299) leaves the least. The
+            ' card and monitor of an earlier click count for nothing.
+            For Each list In {Look(f, "6000"), Look(f, "6000")}
+                Assert.Equal("显卡  影驰 GTX570 黑将 | 2299元", list(4))
+                Assert.Equal("LCD   | 0元", list(5))
+                Assert.Equal("合计金额：5641元", list(9))
+            Next
         End Using
     End Sub
 
@@ -160,10 +167,10 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub WithoutMonitorAndNoCardThatFitsCardTwelveIsTaken()
+    Public Sub WithoutMonitorAndNoCardThatFitsTheCheapestIsTaken()
         Using f = Open()
             Find(Of CheckBox)(f, "CheckBox2").Checked = False
-            Assert.Equal("显卡  华硕 ARES/2DIS/4GD5*2 | 19998元", Look(f, "2100")(4))
+            Assert.Equal("显卡  蓝宝 HD5670 512M GDDR5 至尊版 | 499元", Look(f, "2100")(4))
         End Using
     End Sub
 End Class
