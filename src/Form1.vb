@@ -1,29 +1,29 @@
 Public Class Form1
     ''' <summary>
-    ''' Paired arrays: the name in the first array and the price in the next share an index. Entries
+    ''' Paired arrays: a part's name and its price in the ...Price array share an index. Entries
     ''' from 1 up are the catalogue. Index 0 holds the current pick, and the sums and output read
     ''' only that slot. Prices never assigned stay 0.
     ''' </summary>
     Public cpu(30) As String
-    Public cpu1(30) As Long
+    Public cpuPrice(30) As Long
     Public gpu(30) As String
-    Public gpu1(30) As Long
+    Public gpuPrice(30) As Long
     Public ram(20) As String
-    Public ram1(20) As Long
+    Public ramPrice(20) As Long
     Public mb(20) As String
-    Public mb1(20) As Long
+    Public mbPrice(20) As Long
     Public power(20) As String
-    Public power1(20) As Long
+    Public powerPrice(20) As Long
     Public lcd(20) As String
-    Public lcd1(20) As Long
+    Public lcdPrice(20) As Long
     Public box(20) As String
-    Public box1(20) As Long
+    Public boxPrice(20) As Long
     Public hdd(20) As String
-    Public hdd1(20) As Long
+    Public hddPrice(20) As Long
     Public ssd(20) As String
-    Public ssd1(20) As Long
+    Public ssdPrice(20) As Long
     Public fan(20) As String
-    Public fan1(20) As Long
+    Public fanPrice(20) As Long
     Public sum As Long
     Public sr As Long
     ''' <summary>
@@ -76,23 +76,23 @@ Public Class Form1
 
 
 
-        cpu1(1) = 490
-        cpu1(2) = 750
-        cpu1(3) = 1180
-        cpu1(4) = 1920
-        cpu1(5) = 2060
-        cpu1(6) = 80
-        cpu1(7) = 6300
-        cpu1(8) = 8000
-        cpu1(9) = 710
-        cpu1(10) = 1065
-        cpu1(11) = 1559
-        cpu1(16) = 1700
-        cpu1(17) = 860
-        cpu1(18) = 1050
-        cpu1(19) = 820
-        cpu1(20) = 1280
-        cpu1(21) = 560
+        cpuPrice(1) = 490
+        cpuPrice(2) = 750
+        cpuPrice(3) = 1180
+        cpuPrice(4) = 1920
+        cpuPrice(5) = 2060
+        cpuPrice(6) = 80
+        cpuPrice(7) = 6300
+        cpuPrice(8) = 8000
+        cpuPrice(9) = 710
+        cpuPrice(10) = 1065
+        cpuPrice(11) = 1559
+        cpuPrice(16) = 1700
+        cpuPrice(17) = 860
+        cpuPrice(18) = 1050
+        cpuPrice(19) = 820
+        cpuPrice(20) = 1280
+        cpuPrice(21) = 560
 
 
         mb(1) = "斯巴达克MIH61M-DU3-LF "
@@ -110,20 +110,20 @@ Public Class Form1
         mb(13) = "昂达A75T魔固版 "
         mb(14) = "七彩虹战斧C.A75 X5 V14 "
 
-        mb1(1) = 399
-        mb1(2) = 499
-        mb1(3) = 799
-        mb1(4) = 999
-        mb1(5) = 1599
-        mb1(6) = 1799
-        mb1(7) = 399
-        mb1(8) = 4999
-        mb1(9) = 899
-        mb1(10) = 799
-        mb1(11) = 699
-        mb1(12) = 839
-        mb1(13) = 499
-        mb1(14) = 599
+        mbPrice(1) = 399
+        mbPrice(2) = 499
+        mbPrice(3) = 799
+        mbPrice(4) = 999
+        mbPrice(5) = 1599
+        mbPrice(6) = 1799
+        mbPrice(7) = 399
+        mbPrice(8) = 4999
+        mbPrice(9) = 899
+        mbPrice(10) = 799
+        mbPrice(11) = 699
+        mbPrice(12) = 839
+        mbPrice(13) = 499
+        mbPrice(14) = 599
 
         ram(1) = "威刚 2GB DDR3 1333（万紫千红）"
         ram(2) = "金士顿 4GB DDR3 1333"
@@ -137,17 +137,17 @@ Public Class Form1
         ram(10) = "威刚 4GB DDR3 1333（万紫千红）*2"
 
 
-        ram1(1) = 80
-        ram1(2) = 145
-        ram1(3) = 140
+        ramPrice(1) = 80
+        ramPrice(2) = 145
+        ramPrice(3) = 140
         ' Priced as twice entry 2: 145 * 2 = 290.
-        ram1(4) = ram1(2) * 2
-        ram1(5) = 290
-        ram1(6) = 320
-        ram1(7) = 1120
-        ram1(8) = 5699
-        ram1(9) = 22500
-        ram1(10) = ram1(3) * 2
+        ramPrice(4) = ramPrice(2) * 2
+        ramPrice(5) = 290
+        ramPrice(6) = 320
+        ramPrice(7) = 1120
+        ramPrice(8) = 5699
+        ramPrice(9) = 22500
+        ramPrice(10) = ramPrice(3) * 2
 
 
         hdd(1) = "希捷 500GB 7200.12 16M（串口/散）ST3"
@@ -162,19 +162,19 @@ Public Class Form1
         hdd(10) = "日立 P7K500 500GB 7200转 16MB"
         hdd(11) = "WD 1TB 7200转 64M（串口WD10EURS） "
 
-        hdd1(1) = 250
-        hdd1(2) = 285
-        hdd1(3) = 350
+        hddPrice(1) = 250
+        hddPrice(2) = 285
+        hddPrice(3) = 350
         ' Nothing assigned to a Long stores 0.
-        hdd1(4) = Nothing
-        hdd1(5) = 250
-        hdd1(6) = Nothing
-        hdd1(7) = 325
-        hdd1(8) = 1270
+        hddPrice(4) = Nothing
+        hddPrice(5) = 250
+        hddPrice(6) = Nothing
+        hddPrice(7) = 325
+        hddPrice(8) = 1270
         ' Four of entry 8: 1270 * 4 = 5080.
-        hdd1(9) = hdd1(8) * 4
-        hdd1(10) = 260
-        hdd1(11) = 375
+        hddPrice(9) = hddPrice(8) * 4
+        hddPrice(10) = 260
+        hddPrice(11) = 375
 
 
         gpu(1) = "微星R6850 hawk"
@@ -201,40 +201,40 @@ Public Class Form1
         gpu(22) = "集成"
 
 
-        gpu1(1) = 1099
-        gpu1(2) = 899
-        gpu1(3) = 1699
-        gpu1(4) = 499
-        gpu1(5) = 999
-        gpu1(6) = 1099
-        gpu1(7) = 2299
-        gpu1(8) = 6999
-        gpu1(9) = 7999
+        gpuPrice(1) = 1099
+        gpuPrice(2) = 899
+        gpuPrice(3) = 1699
+        gpuPrice(4) = 499
+        gpuPrice(5) = 999
+        gpuPrice(6) = 1099
+        gpuPrice(7) = 2299
+        gpuPrice(8) = 6999
+        gpuPrice(9) = 7999
         ' Derived prices: entry 10 is 7999 * 2 = 15998, entry 12 is 9999 * 2 = 19998, entry 14 is
         ' 5299 * 4 = 21196.
-        gpu1(10) = gpu1(9) * 2
-        gpu1(11) = 9999
-        gpu1(12) = gpu1(11) * 2
-        gpu1(13) = 5299
-        gpu1(14) = gpu1(13) * 4
-        gpu1(15) = 499
-        gpu1(16) = Nothing
-        gpu1(17) = 799
-        gpu1(18) = 1399
-        gpu1(19) = 599
-        gpu1(20) = 799
-        gpu1(21) = 1399
-        gpu1(22) = Nothing
+        gpuPrice(10) = gpuPrice(9) * 2
+        gpuPrice(11) = 9999
+        gpuPrice(12) = gpuPrice(11) * 2
+        gpuPrice(13) = 5299
+        gpuPrice(14) = gpuPrice(13) * 4
+        gpuPrice(15) = 499
+        gpuPrice(16) = Nothing
+        gpuPrice(17) = 799
+        gpuPrice(18) = 1399
+        gpuPrice(19) = 599
+        gpuPrice(20) = 799
+        gpuPrice(21) = 1399
+        gpuPrice(22) = Nothing
 
         box(1) = " 酷冷至尊霹雳战神（TC-230-KKP1）"
         box(2) = "先马 冰麒麟i9"
         box(3) = "酷冷至尊 特警430"
         box(4) = "自选"
 
-        box1(1) = 190
-        box1(2) = 399
-        box1(3) = 329
-        box1(4) = 300
+        boxPrice(1) = 190
+        boxPrice(2) = 399
+        boxPrice(3) = 329
+        boxPrice(4) = 300
 
         power(1) = "机箱自带"
         power(2) = " 航嘉多核DH6"
@@ -246,15 +246,15 @@ Public Class Form1
         power(8) = "Tt ToughPower 1500W（W0171）"
         power(9) = "阿尔萨斯 EPS 1500ELA（80+）"
 
-        power1(1) = Nothing
-        power1(2) = 368
-        power1(3) = 248
-        power1(4) = 419
-        power1(5) = 449
-        power1(6) = 859
-        power1(7) = 2399
-        power1(8) = 2480
-        power1(9) = 3480
+        powerPrice(1) = Nothing
+        powerPrice(2) = 368
+        powerPrice(3) = 248
+        powerPrice(4) = 419
+        powerPrice(5) = 449
+        powerPrice(6) = 859
+        powerPrice(7) = 2399
+        powerPrice(8) = 2480
+        powerPrice(9) = 3480
 
         lcd(1) = "AOC 919SW+"
         lcd(2) = "三星E2220W 液晶显示器        "
@@ -270,19 +270,19 @@ Public Class Form1
         lcd(12) = "优冠科技 VIEWG A2056"
         lcd(13) = "三星 S27A950D "
 
-        lcd1(1) = 650
-        lcd1(2) = 960
-        lcd1(3) = 828
-        lcd1(4) = 1080
-        lcd1(5) = 730
-        lcd1(6) = 1299
-        lcd1(7) = 1670
-        lcd1(8) = 2200
-        lcd1(9) = 7500
-        lcd1(10) = 8600
-        lcd1(11) = 819
-        lcd1(12) = 588
-        lcd1(13) = 4239
+        lcdPrice(1) = 650
+        lcdPrice(2) = 960
+        lcdPrice(3) = 828
+        lcdPrice(4) = 1080
+        lcdPrice(5) = 730
+        lcdPrice(6) = 1299
+        lcdPrice(7) = 1670
+        lcdPrice(8) = 2200
+        lcdPrice(9) = 7500
+        lcdPrice(10) = 8600
+        lcdPrice(11) = 819
+        lcdPrice(12) = 588
+        lcdPrice(13) = 4239
 
         fan(1) = "超频三Q版青蛇 10版（PA-803AL-1/-A"
         fan(2) = "九州风神 冰凌400 黑玉至尊"
@@ -291,12 +291,12 @@ Public Class Form1
         fan(5) = "超频三 红海10静音版（HP-9219）"
         fan(6) = "超频三 红海至尊版 "
 
-        fan1(1) = 25
-        fan1(2) = 169
-        fan1(3) = 580
-        fan1(4) = 1219
-        fan1(5) = 93
-        fan1(6) = 165
+        fanPrice(1) = 25
+        fanPrice(2) = 169
+        fanPrice(3) = 580
+        fanPrice(4) = 1219
+        fanPrice(5) = 93
+        fanPrice(6) = 165
 
         '初始化下拉列表
         If ComboBox1.Items.Count = 0 Then
@@ -418,9 +418,9 @@ Public Class Form1
 
         ' Slot 0 is what the totals and the output read.
         cpu(0) = cpu(i)
-        cpu1(0) = cpu1(i)
+        cpuPrice(0) = cpuPrice(i)
 
-        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+        sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + lcdPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0)
         sr = m - sum
 
         '智能推荐主板
@@ -467,8 +467,8 @@ Public Class Form1
             j = ComboBox2.SelectedIndex
         End If
         mb(0) = mb(j)
-        mb1(0) = mb1(j)
-        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+        mbPrice(0) = mbPrice(j)
+        sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + lcdPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0)
 
 
         '智能推荐内存
@@ -485,8 +485,8 @@ Public Class Form1
             j = ComboBox3.SelectedIndex
         End If
         ram(0) = ram(j)
-        ram1(0) = ram1(j)
-        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+        ramPrice(0) = ramPrice(j)
+        sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + lcdPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0)
 
 
         '智能推荐硬盘
@@ -505,12 +505,12 @@ Public Class Form1
             j = ComboBox4.SelectedIndex
         End If
         hdd(0) = hdd(j)
-        hdd1(0) = hdd1(j)
-        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0)
+        hddPrice(0) = hddPrice(j)
+        sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + lcdPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0)
 
 
         ' From here the total also counts the cooler.
-        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+        sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + lcdPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0) + fanPrice(0)
 
         '智能推荐机箱
         If ComboBox7.SelectedIndex = 0 Then
@@ -527,7 +527,7 @@ Public Class Form1
             j = ComboBox7.SelectedIndex
         End If
         box(0) = box(j)
-        box1(0) = box1(j)
+        boxPrice(0) = boxPrice(j)
 
         '智能推荐电源
         If ComboBox10.SelectedIndex = 0 Then
@@ -563,7 +563,7 @@ Public Class Form1
 
         End If
         power(0) = power(p)
-        power1(0) = power1(p)
+        powerPrice(0) = powerPrice(p)
 
         '智能推荐散热风扇
         If ComboBox8.SelectedIndex = 0 Then
@@ -572,23 +572,23 @@ Public Class Form1
             ' bands are 500 or less, 500 to below 1800, and 1800 or more.
             If InStr(cpu(0), "散") Then
 
-                If cpu1(0) <= 500 Then
+                If cpuPrice(0) <= 500 Then
                     j = 1
-                ElseIf cpu1(0) > 500 And cpu1(0) < 1800 Then
+                ElseIf cpuPrice(0) > 500 And cpuPrice(0) < 1800 Then
                     j = 2
                 Else
                     j = 3
                 End If
             Else
                 fan(0) = Nothing
-                fan1(0) = Nothing
+                fanPrice(0) = Nothing
                 j = 0
             End If
         Else
             j = ComboBox8.SelectedIndex
         End If
         fan(0) = fan(j)
-        fan1(0) = fan1(j)
+        fanPrice(0) = fanPrice(j)
 
 
         '智能推荐显卡
@@ -623,7 +623,7 @@ Public Class Form1
         Else
             ' The remaining budget is the typed amount less the parts chosen so far. The card and
             ' monitor in slot 0 are still those of the last click, so they are left out.
-            sum = cpu1(0) + ram1(0) + mb1(0) + power1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+            sum = cpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0) + fanPrice(0)
             sr = m - sum
 
             ' Long.MaxValue marks "nothing fitted"; any remainder beats it.
@@ -633,7 +633,7 @@ Public Class Form1
             ' leaves the smallest non-negative remainder. With sr = 2000, entry 3 (1699) wins,
             ' leaving 301. On a tie, strict < keeps the lower index.
             For sc = 1 To 13
-                t = sr - gpu1(sc)
+                t = sr - gpuPrice(sc)
                 If t >= 0 And t < min Then
                     min = t
                     j = sc
@@ -650,11 +650,11 @@ Public Class Form1
         If j = 0 Then
             gpu(0) = "集成"
             ' Nothing stored in a Long gives 0, so integrated graphics adds nothing to the total.
-            gpu1(0) = Nothing
+            gpuPrice(0) = Nothing
         Else
 
             gpu(0) = gpu(j)
-            gpu1(0) = gpu1(j)
+            gpuPrice(0) = gpuPrice(j)
 
         End If
 
@@ -666,14 +666,14 @@ Public Class Form1
 
 
                 ' The monitor in slot 0 is still that of the last click, so it is left out.
-                sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+                sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0) + fanPrice(0)
                 sr = m - sum
 
                 min = Long.MaxValue
                 ' Same smallest-remainder search as for the card, over monitor entries 1 to 13.
                 ' Entries 1 and 6 tie on price only for cards, not here.
                 For sc = 1 To 13
-                    t = sr - lcd1(sc)
+                    t = sr - lcdPrice(sc)
                     If t >= 0 And t < min Then
                         min = t
                         j = sc
@@ -690,45 +690,45 @@ Public Class Form1
             End If
 
             lcd(0) = lcd(j)
-            lcd1(0) = lcd1(j)
+            lcdPrice(0) = lcdPrice(j)
         Else
             lcd(0) = Nothing
-            lcd1(0) = Nothing
+            lcdPrice(0) = Nothing
         End If
 
 
-        ' ssd1 is never filled in this code, so it always adds 0.
-        sum = cpu1(0) + gpu1(0) + ram1(0) + mb1(0) + power1(0) + lcd1(0) + box1(0) + hdd1(0) + ssd1(0) + fan1(0)
+        ' ssdPrice is never filled in this code, so it always adds 0.
+        sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + lcdPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0) + fanPrice(0)
         ' a is never changed in the code shown, so this branch always runs unless an error jumped
         ' to label 10.
         If a = 0 Then
             TextBox2.Text = "CPU  " + cpu(0)
             ' CStr of the price with the currency suffix, for example 490 shows as "490元".
-            TextBox11.Text = (CStr(cpu1(0)) & "元")
+            TextBox11.Text = (CStr(cpuPrice(0)) & "元")
 
             TextBox3.Text = "主板  " + mb(0)
-            TextBox12.Text = (CStr(mb1(0)) & "元")
+            TextBox12.Text = (CStr(mbPrice(0)) & "元")
 
             TextBox4.Text = "内存  " + ram(0)
-            TextBox13.Text = (CStr(ram1(0)) & "元")
+            TextBox13.Text = (CStr(ramPrice(0)) & "元")
 
             TextBox5.Text = "硬盘  " + hdd(0)
-            TextBox14.Text = (CStr(hdd1(0)) & "元")
+            TextBox14.Text = (CStr(hddPrice(0)) & "元")
 
             TextBox6.Text = "显卡  " + gpu(0)
-            TextBox15.Text = (CStr(gpu1(0)) & "元")
+            TextBox15.Text = (CStr(gpuPrice(0)) & "元")
 
             TextBox7.Text = "LCD  " + lcd(0)
-            TextBox16.Text = (CStr(lcd1(0)) & "元")
+            TextBox16.Text = (CStr(lcdPrice(0)) & "元")
 
             TextBox8.Text = "机箱  " + box(0)
-            TextBox17.Text = (CStr(box1(0)) & "元")
+            TextBox17.Text = (CStr(boxPrice(0)) & "元")
 
             TextBox9.Text = "散热器  " + fan(0)
-            TextBox18.Text = (CStr(fan1(0)) & "元")
+            TextBox18.Text = (CStr(fanPrice(0)) & "元")
 
             TextBox10.Text = "电源  " + power(0)
-            TextBox20.Text = (CStr(power1(0)) & "元")
+            TextBox20.Text = (CStr(powerPrice(0)) & "元")
 
             Label11.Text = "合计金额：" & (CStr(sum) & "元")
 
