@@ -25,14 +25,14 @@ Public Class Form1
     Public fan(20) As String
     Public fanPrice(20) As Long
     Public sum As Long
-    Public sr As Long
+    Public remainder As Long
     ''' <summary>
-    ''' Fields without As are Object. m holds the budget text, and i, j, p and sc hold array
+    ''' Fields without As are Object. budget holds the typed text, and i, j, p and sc hold array
     ''' indexes. j is reused by each step in turn.
     ''' </summary>
     Private p
     Private a = 0
-    Private m
+    Private budget
     Private i
     Private j
     Public flag = 1
@@ -373,36 +373,36 @@ Public Class Form1
         ' budget text that cannot convert to a number fails at the first comparison and lands
         ' there too.
         On Error GoTo 10
-        ' m keeps the raw text. Each comparison below converts it to a number.
-        m = TextBox1.Text
+        ' budget keeps the raw text. Each comparison below converts it to a number.
+        budget = TextBox1.Text
         '智能分配
         If ComboBox1.SelectedIndex = 0 Then
             If CheckBox1.Checked = False Then
 
-                If m <= 2000 Then
+                If budget <= 2000 Then
                     i = 6
-                ElseIf m > 2000 And m <= 3000 Then
+                ElseIf budget > 2000 And budget <= 3000 Then
                     i = 1
-                ElseIf m > 3000 And m <= 5000 Then
+                ElseIf budget > 3000 And budget <= 5000 Then
                     i = 2
-                ElseIf m > 5000 And m <= 7000 Then
+                ElseIf budget > 5000 And budget <= 7000 Then
                     i = 3
-                ElseIf m > 7000 And m <= 10000 Then
+                ElseIf budget > 7000 And budget <= 10000 Then
                     i = 4
-                ElseIf m > 10000 And m <= 20000 Then
+                ElseIf budget > 10000 And budget <= 20000 Then
                     i = 5
-                ElseIf m > 20000 Then
+                ElseIf budget > 20000 Then
                     i = 8
                 End If
             Else
 
                 ' The AMD bands put each boundary in the upper band, unlike the Intel bands. A
                 ' budget of 3000 gives entry 1 on Intel but entry 19 here.
-                If m < 3000 Then
+                If budget < 3000 Then
                     i = 21
-                ElseIf m >= 3000 And m < 5000 Then
+                ElseIf budget >= 3000 And budget < 5000 Then
                     i = 19
-                ElseIf m >= 5000 And m < 8000 Then
+                ElseIf budget >= 5000 And budget < 8000 Then
                     i = 20
                 Else
                     i = 16
@@ -421,7 +421,7 @@ Public Class Form1
         cpuPrice(0) = cpuPrice(i)
 
         sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + lcdPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0)
-        sr = m - sum
+        remainder = budget - sum
 
         '智能推荐主板
         If ComboBox2.SelectedIndex = 0 Then
@@ -473,11 +473,11 @@ Public Class Form1
 
         '智能推荐内存
         If ComboBox3.SelectedIndex = 0 Then
-            If m <= 2000 Then
+            If budget <= 2000 Then
                 j = 1
-            ElseIf m > 2000 And m <= 6000 Then
+            ElseIf budget > 2000 And budget <= 6000 Then
                 j = 3
-            ElseIf m > 6000 Then
+            ElseIf budget > 6000 Then
                 j = 4
 
             End If
@@ -492,11 +492,11 @@ Public Class Form1
         '智能推荐硬盘
         If ComboBox4.SelectedIndex = 0 Then
 
-            If m <= 4000 Then
+            If budget <= 4000 Then
                 j = 2
-            ElseIf m > 4000 And m <= 8000 Then
+            ElseIf budget > 4000 And budget <= 8000 Then
                 j = 11
-            ElseIf m > 8000 And m <= 40000 Then
+            ElseIf budget > 8000 And budget <= 40000 Then
                 j = 8
             Else
                 j = 9
@@ -514,13 +514,13 @@ Public Class Form1
 
         '智能推荐机箱
         If ComboBox7.SelectedIndex = 0 Then
-            If m <= 2000 Then
+            If budget <= 2000 Then
                 j = 1
-            ElseIf m > 2000 And m <= 3000 Then
+            ElseIf budget > 2000 And budget <= 3000 Then
                 j = 3
-            ElseIf m > 3000 And m <= 5000 Then
+            ElseIf budget > 3000 And budget <= 5000 Then
                 j = 4
-            ElseIf m > 5000 Then
+            ElseIf budget > 5000 Then
                 j = 2
             End If
         Else
@@ -537,17 +537,17 @@ Public Class Form1
             ' was set to Nothing.
             If j <> 1 And j <> 3 Then
 
-                If m <= 3000 Then
+                If budget <= 3000 Then
                     p = 3
-                ElseIf m > 3000 And m <= 5000 Then
+                ElseIf budget > 3000 And budget <= 5000 Then
                     p = 2
-                ElseIf m > 5000 And m <= 7000 Then
+                ElseIf budget > 5000 And budget <= 7000 Then
                     p = 5
-                ElseIf m > 7000 And m <= 10000 Then
+                ElseIf budget > 7000 And budget <= 10000 Then
                     p = 6
-                ElseIf m > 10000 And m <= 20000 Then
+                ElseIf budget > 10000 And budget <= 20000 Then
                     p = 7
-                ElseIf m > 20000 And m <= 50000 Then
+                ElseIf budget > 20000 And budget <= 50000 Then
                     p = 8
                 Else
                     p = 9
@@ -594,27 +594,27 @@ Public Class Form1
         '智能推荐显卡
         If CheckBox2.Checked = True Then
             If ComboBox5.SelectedIndex = 0 Then
-                If m <= 2000 Then
+                If budget <= 2000 Then
                     ' j = 0 means integrated graphics. It is reached only for budgets of 2000 or
                     ' less.
                     j = 0
-                ElseIf m > 2000 And m <= 2500 Then
+                ElseIf budget > 2000 And budget <= 2500 Then
                     j = 15
-                ElseIf m > 2500 And m <= 3000 Then
+                ElseIf budget > 2500 And budget <= 3000 Then
                     j = 19
-                ElseIf m > 3000 And m <= 4000 Then
+                ElseIf budget > 3000 And budget <= 4000 Then
                     j = 20
-                ElseIf m > 4000 And m <= 5000 Then
+                ElseIf budget > 4000 And budget <= 5000 Then
                     j = 1
-                ElseIf m > 5000 And m <= 6000 Then
+                ElseIf budget > 5000 And budget <= 6000 Then
                     j = 18
-                ElseIf m > 6000 And m <= 7000 Then
+                ElseIf budget > 6000 And budget <= 7000 Then
                     j = 3
-                ElseIf m > 7000 And m <= 10000 Then
+                ElseIf budget > 7000 And budget <= 10000 Then
                     j = 7
-                ElseIf m > 10000 And m <= 20000 Then
+                ElseIf budget > 10000 And budget <= 20000 Then
                     j = 13
-                ElseIf m > 20000 Then
+                ElseIf budget > 20000 Then
                     j = 9
                 End If
             Else
@@ -624,16 +624,16 @@ Public Class Form1
             ' The remaining budget is the typed amount less the parts chosen so far. The card and
             ' monitor in slot 0 are still those of the last click, so they are left out.
             sum = cpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0) + fanPrice(0)
-            sr = m - sum
+            remainder = budget - sum
 
             ' Long.MaxValue marks "nothing fitted"; any remainder beats it.
             min = Long.MaxValue
 
             ' Without the monitor box checked, the card is the one among entries 1 to 13 that
-            ' leaves the smallest non-negative remainder. With sr = 2000, entry 3 (1699) wins,
-            ' leaving 301. On a tie, strict < keeps the lower index.
+            ' leaves the smallest non-negative remainder. With 2000 left, entry 3 (1699) wins, leaving
+            ' 301. On a tie, strict < keeps the lower index.
             For sc = 1 To 13
-                t = sr - gpuPrice(sc)
+                t = remainder - gpuPrice(sc)
                 If t >= 0 And t < min Then
                     min = t
                     j = sc
@@ -667,13 +667,13 @@ Public Class Form1
 
                 ' The monitor in slot 0 is still that of the last click, so it is left out.
                 sum = cpuPrice(0) + gpuPrice(0) + ramPrice(0) + mbPrice(0) + powerPrice(0) + boxPrice(0) + hddPrice(0) + ssdPrice(0) + fanPrice(0)
-                sr = m - sum
+                remainder = budget - sum
 
                 min = Long.MaxValue
                 ' Same smallest-remainder search as for the card, over monitor entries 1 to 13.
                 ' Entries 1 and 6 tie on price only for cards, not here.
                 For sc = 1 To 13
-                    t = sr - lcdPrice(sc)
+                    t = remainder - lcdPrice(sc)
                     If t >= 0 And t < min Then
                         min = t
                         j = sc
