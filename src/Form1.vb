@@ -703,34 +703,34 @@ Public Class Form1
         ' to label 10.
         If a = 0 Then
             TextBox2.Text = "CPU  " + cpu(0)
-            ' CStr of the price with the currency suffix, for example 490 shows as "490元".
-            TextBox11.Text = (CStr(cpuPrice(0)) & "元")
+            ' The price with the currency suffix, for example 490 shows as "490元".
+            TextBox11.Text = cpuPrice(0) & "元"
 
             TextBox3.Text = "主板  " + mb(0)
-            TextBox12.Text = (CStr(mbPrice(0)) & "元")
+            TextBox12.Text = mbPrice(0) & "元"
 
             TextBox4.Text = "内存  " + ram(0)
-            TextBox13.Text = (CStr(ramPrice(0)) & "元")
+            TextBox13.Text = ramPrice(0) & "元"
 
             TextBox5.Text = "硬盘  " + hdd(0)
-            TextBox14.Text = (CStr(hddPrice(0)) & "元")
+            TextBox14.Text = hddPrice(0) & "元"
 
             TextBox6.Text = "显卡  " + gpu(0)
-            TextBox15.Text = (CStr(gpuPrice(0)) & "元")
+            TextBox15.Text = gpuPrice(0) & "元"
 
             TextBox7.Text = "LCD  " + lcd(0)
-            TextBox16.Text = (CStr(lcdPrice(0)) & "元")
+            TextBox16.Text = lcdPrice(0) & "元"
 
             TextBox8.Text = "机箱  " + box(0)
-            TextBox17.Text = (CStr(boxPrice(0)) & "元")
+            TextBox17.Text = boxPrice(0) & "元"
 
             TextBox9.Text = "散热器  " + fan(0)
-            TextBox18.Text = (CStr(fanPrice(0)) & "元")
+            TextBox18.Text = fanPrice(0) & "元"
 
             TextBox10.Text = "电源  " + power(0)
-            TextBox20.Text = (CStr(powerPrice(0)) & "元")
+            TextBox20.Text = powerPrice(0) & "元"
 
-            Label11.Text = "合计金额：" & (CStr(sum) & "元")
+            Label11.Text = "合计金额：" & sum & "元"
 
         Else
 10:
